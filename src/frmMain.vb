@@ -77,7 +77,7 @@ Public Class frmMain
     End Sub
 
     Private Sub DatenbankLöschenToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DatenbankLöschenToolStripMenuItem1.Click
-        Dim ret As MsgBoxResult = MsgBox("Wollen Sie die Datenbank wirklich Löschen? Dieser schritt ist Unwiederruflich!", MsgBoxStyle.Question & MsgBoxStyle.YesNo)
+        Dim ret As MsgBoxResult = MsgBox("Wollen Sie die Datenbank wirklich Löschen? Dieser schritt ist Unwiederruflich!", MsgBoxStyle.Question Or MsgBoxStyle.YesNo)
         If ret = MsgBoxResult.Yes Then
             ' Saving an empty string wipes the store, then the list is reloaded from the card.
             txtCard.SaveToCard("")
