@@ -61,7 +61,7 @@ Public Class frmMain
                         ListView1.Items(0).SubItems.Add(passS)
                         ListView1.Items(0).SubItems.Add(was)
                     End If
-                Else
+                ElseIf l.Contains("{1}") Then
                     ListView1.Items.Insert(0, name)
                     ListView1.Items(0).SubItems.Add(passS)
                     ListView1.Items(0).SubItems.Add(was)

@@ -46,6 +46,9 @@ Public Class JobTests
         txtCard.SaveToCard("mail{1}abc{2}work{3}" & vbNewLine & "bank{1}xyz{2}home{3}" & vbNewLine)
         Program.Forms.frmMain.Show()
         Assert.Equal({"bank xyz home", "mail abc work"}, Rows())
+        txtCard.SaveToCard("")
+        Program.Forms.frmMain.NeuLadenToolStripMenuItem.PerformClick()
+        Assert.Empty(Rows())
     End Sub
 
     <Fact>
