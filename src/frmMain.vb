@@ -2,9 +2,7 @@ Imports cbcard.net
 
 Public Class frmMain
     Public Function loadData()
-        Dim lines As String = ""
-        lines = cbcard.net.txtCard.LoadFromCard(False)
-        Return lines
+        Return cbcard.net.txtCard.LoadFromCard(False)
     End Function
 
     Private Sub BeendenToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BeendenToolStripMenuItem.Click
