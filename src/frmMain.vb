@@ -34,20 +34,19 @@ Public Class frmMain
         Dim lines As String() = str.Split(vbNewLine.ToCharArray)
 
             For Each line As String In lines
-                Dim l As String = line
-                If l.Contains("{1}") Then
-                    name = l.Remove(l.IndexOf("{1}"))
+                If line.Contains("{1}") Then
+                    name = line.Remove(line.IndexOf("{1}"))
                 End If
-                If l.Contains("{2}") Then
-                    passS = l.Remove(l.IndexOf("{2}"))
-                    ' Each line is "name{1}pass{2}note{3}". The {1} index taken from l also holds
+                If line.Contains("{2}") Then
+                    passS = line.Remove(line.IndexOf("{2}"))
+                    ' Each line is "name{1}pass{2}note{3}". The {1} index taken from line also holds
                     ' in passS, whose prefix is unchanged. Example: "mail{1}abc{2}work{3}" gives
                     ' "mail", "abc", "work".
-                    passS = passS.Remove(0, l.IndexOf("{1}") + 3)
+                    passS = passS.Remove(0, line.IndexOf("{1}") + 3)
                 End If
-                If l.Contains("{3}") Then
-                    was = l.Remove(l.IndexOf("{3}"))
-                    was = was.Remove(0, l.IndexOf("{2}") + 3)
+                If line.Contains("{3}") Then
+                    was = line.Remove(line.IndexOf("{3}"))
+                    was = was.Remove(0, line.IndexOf("{2}") + 3)
                 End If
                 If ListView1.Items.Count > 0 Then
                     ' Lines without markers keep the previous name, password and note, so matching
@@ -59,7 +58,7 @@ Public Class frmMain
                         ListView1.Items(0).SubItems.Add(passS)
                         ListView1.Items(0).SubItems.Add(was)
                     End If
-                ElseIf l.Contains("{1}") Then
+                ElseIf line.Contains("{1}") Then
                     ListView1.Items.Insert(0, name)
                     ListView1.Items(0).SubItems.Add(passS)
                     ListView1.Items(0).SubItems.Add(was)
