@@ -23,7 +23,7 @@ Public Class frmMain
     Sub loadAccounts(Optional ByVal str As String = "")
         ListView1.Items.Clear()
         Dim name As String = ""
-        Dim passS As String = ""
+        Dim password As String = ""
         Dim was As String = ""
         ' An empty argument means read the store from the card.
         If str = "" Then
@@ -38,11 +38,11 @@ Public Class frmMain
                     name = line.Remove(line.IndexOf("{1}"))
                 End If
                 If line.Contains("{2}") Then
-                    passS = line.Remove(line.IndexOf("{2}"))
+                    password = line.Remove(line.IndexOf("{2}"))
                     ' Each line is "name{1}pass{2}note{3}". The {1} index taken from line also holds
-                    ' in passS, whose prefix is unchanged. Example: "mail{1}abc{2}work{3}" gives
+                    ' in password, whose prefix is unchanged. Example: "mail{1}abc{2}work{3}" gives
                     ' "mail", "abc", "work".
-                    passS = passS.Remove(0, line.IndexOf("{1}") + 3)
+                    password = password.Remove(0, line.IndexOf("{1}") + 3)
                 End If
                 If line.Contains("{3}") Then
                     was = line.Remove(line.IndexOf("{3}"))
@@ -51,16 +51,16 @@ Public Class frmMain
                 If ListView1.Items.Count > 0 Then
                     ' Lines without markers keep the previous name, password and note, so matching
                     ' the top row skips them instead of adding duplicates.
-                    If ListView1.Items(0).SubItems(0).Text = name And ListView1.Items(0).SubItems(1).Text = passS And ListView1.Items(0).SubItems(2).Text = was Then
+                    If ListView1.Items(0).SubItems(0).Text = name And ListView1.Items(0).SubItems(1).Text = password And ListView1.Items(0).SubItems(2).Text = was Then
                     Else
                         ' Inserting at 0 lists entries in reverse store order.
                         ListView1.Items.Insert(0, name)
-                        ListView1.Items(0).SubItems.Add(passS)
+                        ListView1.Items(0).SubItems.Add(password)
                         ListView1.Items(0).SubItems.Add(was)
                     End If
                 ElseIf line.Contains("{1}") Then
                     ListView1.Items.Insert(0, name)
-                    ListView1.Items(0).SubItems.Add(passS)
+                    ListView1.Items(0).SubItems.Add(password)
                     ListView1.Items(0).SubItems.Add(was)
                 End If
 
