@@ -18,13 +18,13 @@ Module tools
                 My.Computer.Network.DownloadFile(My.Settings.url, pfad)
                 Dim se As New System.IO.FileStream(pfad, System.IO.FileMode.Open)
                 Dim sr As New System.IO.StreamReader(se)
-                Dim temp As String
+                Dim line As String
                 ' Every line is compared: each line differing from the installed version opens the
                 ' update window, and each matching line reports no update unless start is True.
                 While (sr.Peek() <> -1)
 
-                    temp = sr.ReadLine
-                    If (My.Settings.version <> temp) Then
+                    line = sr.ReadLine
+                    If (My.Settings.version <> line) Then
 
                         frmUpdate.Show()
                     Else
