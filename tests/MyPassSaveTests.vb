@@ -1,6 +1,6 @@
-' The jobs as the program joins them: the default instances of My.Forms, the card through the
+' The windows as the program joins them: the default instances of My.Forms, the card through the
 ' cbcard.net stand-in, and the version file served from here on this machine.
-Public Class JobTests
+Public Class MyPassSaveTests
     Implements IDisposable
 
     Private Shared served As String
